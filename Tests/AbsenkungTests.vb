@@ -1,5 +1,3 @@
-Imports Absenkung_Beispiel_4
-
 <TestFixture>
 Public Class AbsenkungTests
 
